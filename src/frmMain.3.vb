@@ -468,9 +468,10 @@ Partial Public Class frmMain
             mRequest = System.Net.WebRequest.Create(TextBox9.Text)
             Dim mResponse As Net.HttpWebResponse
             mResponse = mRequest.GetResponse
-            Dim reader As New IO.StreamReader(mResponse.GetResponseStream)
-            ' The whole response body is shown as received, markup included.
-            TextBox8.Text = reader.ReadToEnd()
+            Using reader As New IO.StreamReader(mResponse.GetResponseStream)
+                ' The whole response body is shown as received, markup included.
+                TextBox8.Text = reader.ReadToEnd()
+            End Using
         Catch ex As Exception
             TextBox8.Text = "Unable to read data from " & Chr(34) & TextBox9.Text & Chr(34) & " ." & ex.Message
         End Try

@@ -52,8 +52,10 @@ Partial Public Class frmMain
         Try
             Dim myhttpweb As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(Url), System.Net.HttpWebRequest)
             Dim myResponse As Net.HttpWebResponse = DirectCast(myhttpweb.GetResponse(), System.Net.HttpWebResponse)
-            Dim myStreamReader As StreamReader = New StreamReader(myResponse.GetResponseStream())
-            Return myStreamReader.ReadToEnd()
+            ' Closing the reader closes the response and frees its connection for the next request.
+            Using myStreamReader As StreamReader = New StreamReader(myResponse.GetResponseStream())
+                Return myStreamReader.ReadToEnd()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -92,6 +94,7 @@ Partial Public Class frmMain
         Me.TextBox1.Text = My.Settings.LockerPassword
         Me.PictureBox4.BackColor = My.Settings.LockerBackColor
         Me.PictureBox3.BackColor = My.Settings.LockerBackColor
+        Me.TextBox2.Text = My.Settings.LockerBackImage
         If My.Settings.LockerUseImage Then
             Me.RadioButton2.Checked = True
             ' The handler is called directly with Nothing arguments to apply the image-mode
@@ -101,7 +104,6 @@ Partial Public Class frmMain
         Me.PictureBox5.BackColor = My.Settings.LockerTextColor
         Me.Label14.ForeColor = My.Settings.LockerTextColor
         Me.Label14.BackColor = My.Settings.LockerBackColor
-        Me.TextBox2.Text = My.Settings.LockerBackImage
 
         Me.lbVersion.Text = My.Application.Info.Version.ToString
 
