@@ -41,7 +41,11 @@ Partial Public Class frmMain
     Friend WithEvents Label5 As System.Windows.Forms.Label
 
     Public Sub New()
+        ' InitializeComponent checks RadioButton1, whose handler clears LockerUseImage, so the saved
+        ' value is put back for frmMain_Load.
+        Dim lockerUseImage As Boolean = My.Settings.LockerUseImage
         InitializeComponent()
+        My.Settings.LockerUseImage = lockerUseImage
     End Sub
 
     ''' <summary>
