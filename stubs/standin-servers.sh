@@ -7,8 +7,9 @@ set -e
 here=$(cd "$(dirname "$0")" && pwd)
 mkdir -p "$here/ssl" "$here/www/versions" "$here/www/files"
 cd "$here/ssl"
+# A CA of its own each time it is made, so that its name does not clash with one trusted before.
 if [ ! -f server.crt ]; then
-    openssl req -x509 -newkey rsa:2048 -nodes -keyout ca.key -out ca.crt -days 3650 -subj "/CN=TaltaNix stand-in CA" 2>/dev/null
+    openssl req -x509 -newkey rsa:2048 -nodes -keyout ca.key -out ca.crt -days 3650 -subj "/CN=TaltaNix stand-in CA $(date +%s%N)" 2>/dev/null
     openssl req -newkey rsa:2048 -nodes -keyout server.key -out server.csr -subj "/CN=updates.example" 2>/dev/null
     echo "subjectAltName=DNS:updates.example,DNS:speedtest.example" > san.ext
     openssl x509 -req -in server.csr -CA ca.crt -CAkey ca.key -CAcreateserial -out server.crt -days 3650 -extfile san.ext 2>/dev/null
