@@ -82,6 +82,7 @@ Partial Class LockForm
         Me.Controls.Add(Me.Label1)
         Me.Name = "LockForm"
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Locked"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -8,7 +8,7 @@ Public Class LockForm
     Private Sub LockForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Borderless and filling the screen, above every other window until it is unlocked.
         Me.FormBorderStyle = FormBorderStyle.None
-        Me.WindowState = FormWindowState.Maximized
+        Me.Bounds = Screen.PrimaryScreen.Bounds
         Me.TopMost = True
 
         ' The same look as the preview on the Locker tab.
