@@ -34,7 +34,7 @@ Namespace System.Management
         Private Shared Function VideoController(ByVal device As String, ByVal number As Integer) As ManagementObject
             Dim vendor As String = ReadValue(device, "vendor").Replace("0x", "").ToUpperInvariant()
             Dim model As String = ReadValue(device, "device").Replace("0x", "").ToUpperInvariant()
-            Dim name As String = PciName(vendor, model)
+            Dim name As String = "PCI display controller VEN_" & vendor & " DEV_" & model
             Dim mo As New ManagementObject
             mo.Properties("DeviceID") = "VideoController" & number
             mo.Properties("Name") = name
@@ -57,27 +57,6 @@ Namespace System.Management
             mo.Properties("SystemCreationClassName") = "Win32_ComputerSystem"
             mo.Properties("SystemName") = Environment.MachineName
             Return mo
-        End Function
-
-        ''' <summary>
-        ''' The vendor and device names from the PCI id list when the machine has one, else the ids.
-        ''' </summary>
-        Private Shared Function PciName(ByVal vendor As String, ByVal model As String) As String
-            Dim vendorName As String = Nothing
-            For Each list As String In {"/usr/share/misc/pci.ids", "/usr/share/hwdata/pci.ids"}
-                If Not File.Exists(list) Then Continue For
-                For Each line As String In File.ReadLines(list)
-                    If vendorName Is Nothing Then
-                        If line.StartsWith(vendor.ToLowerInvariant() & "  ") Then vendorName = line.Substring(6)
-                    ElseIf line.StartsWith(vbTab & model.ToLowerInvariant() & "  ") Then
-                        Return vendorName & " " & line.Substring(7)
-                    ElseIf Not line.StartsWith(vbTab) AndAlso Not line.StartsWith("#") Then
-                        Exit For
-                    End If
-                Next
-                If vendorName IsNot Nothing Then Return vendorName & " device " & model
-            Next
-            Return "PCI display controller VEN_" & vendor & " DEV_" & model
         End Function
 
         Private Shared Function ReadValue(ByVal device As String, ByVal name As String) As String
