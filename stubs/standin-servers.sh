@@ -8,9 +8,15 @@ here=$(cd "$(dirname "$0")" && pwd)
 mkdir -p "$here/ssl" "$here/www/versions" "$here/www/files"
 cd "$here/ssl"
 # A CA of its own each time it is made, so that its name does not clash with one trusted before.
-if [ ! -f server.crt ]; then
-    openssl req -x509 -newkey rsa:2048 -nodes -keyout ca.key -out ca.crt -days 3650 -subj "/CN=TaltaNix stand-in CA $(date +%s%N)" 2>/dev/null
+[ -f ca.crt ] || openssl req -x509 -newkey rsa:2048 -nodes -keyout ca.key -out ca.crt -days 3650 -subj "/CN=TaltaNix stand-in CA $(date +%s%N)" 2>/dev/null
+# Mono's https listener drops every connection when a private part of the key is a byte short (its
+# top byte zero: the private exponent, 256 bytes, or dp, dq, qinv, 128): make the key again until none is.
+until [ -f server.key ] && openssl rsa -in server.key -traditional -outform DER 2>/dev/null | openssl asn1parse -inform DER |
+        awk '/INTEGER/ { n++; sub(/.*l= */, ""); if ((n == 4 && $1 < 256) || (n > 4 && $1 < 128)) short = 1 } END { exit short }'; do
     openssl req -newkey rsa:2048 -nodes -keyout server.key -out server.csr -subj "/CN=updates.example" 2>/dev/null
+    rm -f server.crt
+done
+if [ ! -f server.crt ]; then
     echo "subjectAltName=DNS:updates.example,DNS:speedtest.example" > san.ext
     openssl x509 -req -in server.csr -CA ca.crt -CAkey ca.key -CAcreateserial -out server.crt -days 3650 -extfile san.ext 2>/dev/null
 fi
