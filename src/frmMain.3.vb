@@ -501,10 +501,15 @@ Partial Public Class frmMain
 
         Dim number1 As Double = Math.Round(dif, 0)
 
-        ' With dif = 4 this gives 256, and the label below shows 256 / 1024 = 0.25.
-        Dim number As Double = Math.Round(1024 / dif)
+        If e.Error Is Nothing Then
+            ' Kilobits per second from the downloaded size. With 1 MB and dif = 4 this gives 2048,
+            ' and the label below shows 2048 / 1024 = 2.
+            Dim number As Double = Math.Round(New FileInfo(Application.StartupPath & "\speedtest.txt").Length * 8 / 1024 / dif)
 
-        Label43.Text = "Internet Speed : " & (number / 1024) & " mbit/s"
+            Label43.Text = "Internet Speed : " & (number / 1024) & " mbit/s"
+        Else
+            Label43.Text = "Internet Speed : " & e.Error.Message
+        End If
 
         Panel11.Visible = False
 

@@ -6,16 +6,35 @@ Public Class InternetTests
             Sub()
                 Dim form As frmMain = Ui.ShowMain()
                 Ui.Click(form.Label44)
-                form.ComboBox1.Text = "1 MB"
+                form.ComboBox1.Text = "10 MB"
                 form.Button1.PerformClick()
                 Ui.Click(form.Label26)
 
+                Dim clock As Stopwatch = Stopwatch.StartNew()
                 form.Button12.PerformClick()
                 Assert.Equal("Testing...", form.Label43.Text)
                 Assert.True(Ui.WaitFor(Function() form.Label43.Text.StartsWith("Internet Speed : ")), form.Label43.Text)
+                clock.Stop()
 
                 Assert.Matches("^Internet Speed : [\d.,E+-]+ mbit/s$", form.Label43.Text)
+                ' 80 mbit in at most the time the test waited.
+                Dim speed As Double = Double.Parse(form.Label43.Text.Split(" "c)(3))
+                Assert.InRange(speed * clock.Elapsed.TotalSeconds, 79.0, Double.MaxValue)
                 Assert.Equal(400, form.ProgressBar3.Width)
+                Assert.False(form.Panel11.Visible)
+                Assert.False(IO.File.Exists(Path.Combine(Application.StartupPath, "speedtest.txt")))
+
+                ' A refused download is reported, not shown as a speed.
+                Dim served As String = Ui.RepoPath("stubs", "www", "files", "10mb.bin")
+                IO.File.Move(served, served & ".away")
+                Try
+                    form.Button12.PerformClick()
+                    Assert.True(Ui.WaitFor(Function() form.Label43.Text <> "Testing..."))
+                Finally
+                    IO.File.Move(served & ".away", served)
+                End Try
+                Assert.Contains("(404)", form.Label43.Text)
+                Assert.DoesNotContain("mbit/s", form.Label43.Text)
                 Assert.False(form.Panel11.Visible)
                 Assert.False(IO.File.Exists(Path.Combine(Application.StartupPath, "speedtest.txt")))
             End Sub)
