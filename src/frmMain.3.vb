@@ -347,7 +347,7 @@ Partial Public Class frmMain
             ' In Windows Script Host, 1 means a normal window.
             shortcutLink.WindowStyle = 1
 
-            shortcutLink.WorkingDirectory = TargetPath
+            shortcutLink.WorkingDirectory = Path.GetDirectoryName(TargetPath)
 
             ' An empty icon path leaves the shortcut's default icon in place.
             If Not String.IsNullOrEmpty(IconLocation) Then

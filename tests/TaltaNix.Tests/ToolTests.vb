@@ -148,7 +148,7 @@ Public Class ToolTests
                 Assert.Equal("[INFO] Saved...", form.Label41.Text)
                 Dim lines As String() = IO.File.ReadAllLines(link)
                 Assert.Contains("TargetPath=/usr/bin/editor", lines)
-                Assert.Contains("WorkingDirectory=/usr/bin/editor", lines)
+                Assert.Contains("WorkingDirectory=/usr/bin", lines)
                 Assert.Contains("IconLocation=/usr/share/icons/editor.ico", lines)
                 Assert.Contains("Description=Text editor", lines)
                 Assert.Contains("WindowStyle=1", lines)
