@@ -88,9 +88,9 @@ Partial Public Class frmMain
 
     Private Sub Form1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lbVersion.MouseDown, PictureBox1.MouseDown, Label7.MouseDown, Panel7.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' Stored negated, so that Offset below subtracts the click point from the cursor
-            ' position.
-            Me.mouseOffset = New Point(-e.X, -e.Y)
+            ' The form's corner less the cursor, so that Offset below keeps the form where it was
+            ' against the cursor, whichever control the drag starts on.
+            Me.mouseOffset = New Point(Me.Left - Control.MousePosition.X, Me.Top - Control.MousePosition.Y)
             Me.isMouseDown = True
         End If
     End Sub

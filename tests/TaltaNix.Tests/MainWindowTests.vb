@@ -35,6 +35,14 @@ Public Class MainWindowTests
                 Assert.True(form.RadioButton2.Checked)
                 Assert.Equal(image, form.TextBox2.Text)
                 Assert.NotNull(form.PictureBox3.Image)
+
+                ' Pressing on the title and moving with the cursor still leaves the window where it was.
+                form.Location = New Point(40, 30)
+                Dim press As New MouseEventArgs(MouseButtons.Left, 1, 10, 5, 0)
+                For Each handler As String In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
+                    GetType(Control).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form.lbVersion, {press})
+                Next
+                Assert.Equal(New Point(40, 30), form.Location)
             End Sub)
     End Sub
 
