@@ -225,6 +225,7 @@ Partial Public Class frmMain
             My.Settings.LockerUseImage = False
             Button8.Enabled = False
             PictureBox3.Image = Nothing
+            PictureBox3.BackgroundImage = Nothing
         End If
     End Sub
 
@@ -254,7 +255,9 @@ Partial Public Class frmMain
         If cd.ShowDialog = Windows.Forms.DialogResult.OK Then
             TextBox2.Text = cd.FileName
             My.Settings.LockerBackImage = cd.FileName
-            ' Image.FromFile keeps the file open for as long as the image exists.
+            ' Image.FromFile keeps the file open for as long as the image exists, so the one before
+            ' is disposed.
+            If PictureBox3.BackgroundImage IsNot Nothing Then PictureBox3.BackgroundImage.Dispose()
             PictureBox3.BackgroundImage = Image.FromFile(cd.FileName)
         End If
 
