@@ -22,7 +22,7 @@ Partial Public Class frmMain
                     Label20.Text += "AcceleratorCapabilities: " & MO("AcceleratorCapabilities") & vbCrLf
                 Else
                     ' DirectCast needs the value's runtime type to be exactly UInt16(). Any other
-                    ' array type throws, and the Catch then replaces all the output.
+                    ' array type throws, and the Catch then ends the listing.
                     Dim arr As UInt16() = DirectCast(MO("AcceleratorCapabilities"), UInt16())
                     For Each Str As UInt16 In arr
                         ' Each array entry repeats the label on its own line. For example, entries
@@ -86,8 +86,8 @@ Partial Public Class frmMain
                 If MO("PowerManagementCapabilities") Is Nothing Then
                     Label20.Text += "PowerManagementCapabilities: " & MO("PowerManagementCapabilities") & vbCrLf
                 Else
-                    ' Same cast rule as for AcceleratorCapabilities. A different array type aborts
-                    ' the whole listing.
+                    ' Same cast rule as for AcceleratorCapabilities. A different array type ends
+                    ' the listing.
                     Dim arr As UInt16() = DirectCast(MO("PowerManagementCapabilities"), UInt16())
                     For Each Str As UInt16 In arr
                         Label20.Text += "PowerManagementCapabilities: " & CUInt(Str) & vbCrLf
@@ -111,10 +111,9 @@ Partial Public Class frmMain
                 Label20.Text += "------------------------------------" & vbCrLf
             Next
         Catch ex As Exception
-            ' Plain assignment rather than +=, so one failure wipes the header and every adapter
-            ' block already written, leaving only the message. An InvalidCastException from a
-            ' DirectCast below ends here too.
-            Label20.Text = "Error while getting data : " & ex.Message
+            ' Appended after the header and the adapter blocks already written. An
+            ' InvalidCastException from a DirectCast above ends here too.
+            Label20.Text += "Error while getting data : " & ex.Message
         End Try
     End Sub
 

@@ -178,8 +178,7 @@ Partial Public Class frmMain
                 End If
             Next
         Catch ex As Exception
-            ' This replaces the whole text, header included, dropping the drives already listed.
-            Me.Label20.Text = "Error while getting data : " & ex.Message
+            Me.Label20.Text += "Error while getting data : " & ex.Message
         End Try
     End Sub
 
