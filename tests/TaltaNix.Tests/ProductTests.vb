@@ -29,12 +29,12 @@ Public Class ProductTests
                 Dim form As frmMain = Ui.ShowMain()
                 Ui.Click(form.Label6)
                 Dim buttons As New Dictionary(Of Button, String()) From {
-                    {form.Button4, {Code.cleaner, "frmMain.3.vb"}}, {form.Button11, {Code.alwaysontopform, "LockForm.vb"}},
-                    {form.Button13, {Code.createcensorform, "frmMain.3.vb"}}, {form.Button14, {Code.sizeablepanel, "CensorForm.vb"}},
-                    {form.Button24, {Code.closeallbutthis, "frmMain.3.vb"}}, {form.Button28, {Code.TTS, "frmMain.3.vb"}},
-                    {form.Button16, {Code.videocontroller, "frmMain.2.vb"}}, {form.Button17, {Code.drives, "frmMain.vb"}},
-                    {form.Button18, {Code.computerinfo, "frmMain.vb"}}, {form.Button23, {Code.shortcut, "frmMain.3.vb"}},
-                    {form.Button25, {Code.getcode, "frmMain.3.vb"}}, {form.Button26, {Code.benchmark, "frmMain.3.vb"}}}
+                    {form.Button4, {Code.cleaner, "frmMain.Handlers.vb"}}, {form.Button11, {Code.alwaysontopform, "LockForm.vb"}},
+                    {form.Button13, {Code.createcensorform, "frmMain.Handlers.vb"}}, {form.Button14, {Code.sizeablepanel, "CensorForm.vb"}},
+                    {form.Button24, {Code.closeallbutthis, "frmMain.Handlers.vb"}}, {form.Button28, {Code.TTS, "frmMain.Handlers.vb"}},
+                    {form.Button16, {Code.videocontroller, "frmMain.VideoControllers.vb"}}, {form.Button17, {Code.drives, "frmMain.vb"}},
+                    {form.Button18, {Code.computerinfo, "frmMain.vb"}}, {form.Button23, {Code.shortcut, "frmMain.Handlers.vb"}},
+                    {form.Button25, {Code.getcode, "frmMain.Handlers.vb"}}, {form.Button26, {Code.benchmark, "frmMain.Handlers.vb"}}}
                 For Each button In buttons
                     button.Key.PerformClick()
                     Application.DoEvents()
