@@ -482,15 +482,11 @@ Partial Public Class frmMain
     End Sub
     Private Sub client_ProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
 
-        Dim mbReceived As Double = Double.Parse(e.BytesReceived.ToString())
-
-        Dim mbTotal As Double = Double.Parse(e.TotalBytesToReceive.ToString())
-
-        Dim percent As Double = mbReceived / mbTotal * 100
+        Dim percent As Double = e.BytesReceived / e.TotalBytesToReceive * 100
 
         ' The bar is 4 pixels wide per percent, so 100% is 400 x 20. For example, 512 KB of 1 MB
         ' is 50%, which gives 200 pixels.
-        ProgressBar3.Size = New Size(Integer.Parse(Math.Truncate(percent).ToString()) * 4, 20)
+        ProgressBar3.Size = New Size(CInt(Math.Truncate(percent)) * 4, 20)
     End Sub
     ''' <summary>
     ''' Tick count in milliseconds, taken when Button12 starts the download.
@@ -501,8 +497,6 @@ Partial Public Class frmMain
 
         ' TickCount is in milliseconds, so dif is in seconds. For example, 4000 ms gives 4.
         Dim dif As Double = Math.Floor(totaltime - starttime) / 1000
-
-        Dim number1 As Double = Math.Round(dif, 0)
 
         If e.Error Is Nothing Then
             ' Kilobits per second from the downloaded size. With 1 MB and dif = 4 this gives 2048,

@@ -27,7 +27,7 @@ Partial Public Class frmMain
                     For Each Str As UInt16 In arr
                         ' Each array entry repeats the label on its own line. For example, entries
                         ' {2, 3} give two "AcceleratorCapabilities:" lines.
-                        Label20.Text += "AcceleratorCapabilities: " & CUInt(Str) & vbCrLf
+                        Label20.Text += "AcceleratorCapabilities: " & Str & vbCrLf
                     Next
                 End If
                 Label20.Text += "AdapterCompatibility: " & MO("AdapterCompatibility") & vbCrLf
@@ -90,7 +90,7 @@ Partial Public Class frmMain
                     ' the listing.
                     Dim arr As UInt16() = DirectCast(MO("PowerManagementCapabilities"), UInt16())
                     For Each Str As UInt16 In arr
-                        Label20.Text += "PowerManagementCapabilities: " & CUInt(Str) & vbCrLf
+                        Label20.Text += "PowerManagementCapabilities: " & Str & vbCrLf
                     Next
                 End If
                 Label20.Text += "PowerManagementSupported: " & MO("PowerManagementSupported") & vbCrLf
