@@ -34,7 +34,7 @@ Public Class CensorForm
 
 #End Region
 #End Region
-    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub CensorForm_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         If (e.Button <> MouseButtons.Left) Then
             Return
         End If
@@ -42,7 +42,7 @@ Public Class CensorForm
         isMouseDown = True
     End Sub
 
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub CensorForm_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If (isMouseDown) Then
             Dim mousePos As Point = MousePosition
             mousePos.Offset(mouseOffset.X, mouseOffset.Y)
@@ -50,7 +50,7 @@ Public Class CensorForm
         End If
     End Sub
 
-    Private Sub Form1_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub CensorForm_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
         If (e.Button <> MouseButtons.Left) Then
             Return
         End If

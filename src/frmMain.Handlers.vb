@@ -71,14 +71,14 @@ Partial Public Class frmMain
         Button1.Visible = False
     End Sub
 
-    Private Sub Form1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lbVersion.MouseUp, PictureBox1.MouseUp, Label7.MouseUp, Panel7.MouseUp
+    Private Sub TitleBar_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lbVersion.MouseUp, PictureBox1.MouseUp, Label7.MouseUp, Panel7.MouseUp
 
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.isMouseDown = False
         End If
     End Sub
 
-    Private Sub Form1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lbVersion.MouseMove, PictureBox1.MouseMove, Label7.MouseMove, Panel7.MouseMove
+    Private Sub TitleBar_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lbVersion.MouseMove, PictureBox1.MouseMove, Label7.MouseMove, Panel7.MouseMove
         If Me.isMouseDown Then
             Dim mousePos As Point = Control.MousePosition
             mousePos.Offset(Me.mouseOffset.X, Me.mouseOffset.Y)
@@ -86,7 +86,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub Form1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lbVersion.MouseDown, PictureBox1.MouseDown, Label7.MouseDown, Panel7.MouseDown
+    Private Sub TitleBar_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lbVersion.MouseDown, PictureBox1.MouseDown, Label7.MouseDown, Panel7.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' The form's corner less the cursor, so that Offset below keeps the form where it was
             ' against the cursor, whichever control the drag starts on.
@@ -307,8 +307,8 @@ Partial Public Class frmMain
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
         ' Cleaning waits for the fifth tick so the busy picture and the message can show before
         ' DeleteWinTemp blocks the UI thread.
-        i += 1
-        If i = 5 Then
+        cleanerTicks += 1
+        If cleanerTicks = 5 Then
             Try
                 DeleteWinTemp()
                 ' Chr(34) puts double quotes around Clear.
@@ -320,7 +320,7 @@ Partial Public Class frmMain
             Button9.Visible = True
             PictureBox6.Visible = False
             ' Reset so the next Clear press waits another five ticks.
-            i = 0
+            cleanerTicks = 0
             Timer2.Stop()
         End If
     End Sub
@@ -334,7 +334,7 @@ Partial Public Class frmMain
         Button1.Enabled = False
     End Sub
 
-    Public Sub CreateShortcut(ByVal SaveLocation As String, ByVal TargetPath As String, ByVal IconLocation As String, ByVal Desciption As String)
+    Public Sub CreateShortcut(ByVal SaveLocation As String, ByVal TargetPath As String, ByVal IconLocation As String, ByVal Description As String)
         Try
             ' Late-bound COM object, so member names below are checked only at run time. Any
             ' failure ends up in the catch.
@@ -343,7 +343,7 @@ Partial Public Class frmMain
             ' The WScript.Shell shortcut object expects SaveLocation to end in .lnk or .url.
             Dim shortcutLink = shell.CreateShortcut(SaveLocation)
 
-            shortcutLink.Description = Desciption
+            shortcutLink.Description = Description
 
             shortcutLink.TargetPath = TargetPath
 
@@ -493,10 +493,10 @@ Partial Public Class frmMain
     ''' </summary>
     Dim starttime As Double
     Private Sub client_DownloadCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
-        Dim totaltime As Double = Environment.TickCount
+        Dim endtime As Double = Environment.TickCount
 
         ' TickCount is in milliseconds, so dif is in seconds. For example, 4000 ms gives 4.
-        Dim dif As Double = Math.Floor(totaltime - starttime) / 1000
+        Dim dif As Double = Math.Floor(endtime - starttime) / 1000
 
         If e.Error Is Nothing Then
             ' Kilobits per second from the downloaded size. With 1 MB and dif = 4 this gives 2048,

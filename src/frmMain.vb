@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Dim i As Integer = 0
+    Dim cleanerTicks As Integer = 0
     Private WithEvents wc As New WebClient
 
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
@@ -67,14 +67,14 @@ Partial Public Class frmMain
     ''' Expects a local file path and returns its FileVersion string, or Nothing when the file is
     ''' missing or unreadable.
     ''' </summary>
-    Function readDataVersion(ByVal dataurl As String)
+    Function readDataVersion(ByVal filePath As String)
         Try
-            Return Diagnostics.FileVersionInfo.GetVersionInfo(dataurl).FileVersion
+            Return Diagnostics.FileVersionInfo.GetVersionInfo(filePath).FileVersion
         Catch ex As Exception
         End Try
     End Function
 
-    Private Sub LinkLabel1_Click(sender As Object, e As EventArgs) Handles Label44.Click
+    Private Sub Label44_Click(sender As Object, e As EventArgs) Handles Label44.Click
         Me.TabControl1.SelectedTab = Me.tpSettings
         Me.Button1.Visible = True
     End Sub
