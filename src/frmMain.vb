@@ -134,21 +134,18 @@ Partial Public Class frmMain
         ' This is an exact string comparison, so the online file must hold the version text
         ' exactly as FileVersion reports it, with no trailing newline or spaces. Any mismatch
         ' counts as an update, including a failed download or a missing local install.
-        If Me.lbPTOnlineVersion.Text = Me.lbPTVersion.Text Then
-        Else
+        If Me.lbPTOnlineVersion.Text <> Me.lbPTVersion.Text Then
             Me.Label22.Text += " - Update available."
             ' Button10 and Label5 are shared by all three checks; any single mismatch shows them.
             Me.Button10.Visible = True
             Me.Label5.Visible = True
         End If
-        If Me.lbKUOnlineVersion.Text = Me.lbVersion.Text Then
-        Else
+        If Me.lbKUOnlineVersion.Text <> Me.lbVersion.Text Then
             Me.Label27.Text += " - Update available."
             Me.Button10.Visible = True
             Me.Label5.Visible = True
         End If
-        If Me.lbKOnlineVersion.Text = Me.lbKVersion.Text Then
-        Else
+        If Me.lbKOnlineVersion.Text <> Me.lbKVersion.Text Then
             Me.Label28.Text += " - Update available."
             Me.Button10.Visible = True
             Me.Label5.Visible = True
